@@ -45,6 +45,7 @@ Public Class Form1
         Monme = 0   '問題数をリセット
         Seikai = 0  'せいかい数もリセット
         Kankaku = TB_Kankaku.Value  '問題間隔をセット
+        Timer1.Interval = Kankaku * 1000  'タイマーにも問題間隔をセット
         L_Monme.Text = Monme.ToString   '問題数をリセット
         L_Seikai.Text = Seikai.ToString   'せいかい数をリセット
         L_Kankaku.Text = Kankaku.ToString   '問題間隔をリセット
