@@ -14,16 +14,12 @@ Public Class Form1
     Dim Kjikan As TimeSpan      '時間
     Dim Kankaku As Single       '問題出し間隔
 
-    Dim pinpon_string As String = "pinpon"
-    Dim W_pinpon As System.IO.Stream = My.Resources.ResourceManager.GetObject(pinpon_string)
+    Dim W_pinpon As System.IO.Stream = My.Resources.ResourceManager.GetObject("pinpon")
     Dim W_bu As System.IO.Stream = My.Resources.bu   '間違い時の音
     Dim W_jikangire As System.IO.Stream = My.Resources.jikangire_w   '時間切れの音
     Dim W_fanfare As System.IO.Stream = My.Resources.fanfare   '終了時のファンファーレ
 
     Dim Oto(4, 7) As System.IO.Stream    'resourceの音名とおとめの音名は同じなので
-
-    Dim sender As Object
-    Dim e As EventArgs
 
 
     Private Sub Form1_Load(sender As Object, e As EventArgs) Handles MyBase.Load
@@ -233,7 +229,7 @@ Public Class Form1
         ' plays the fanfare.
         If Zenmon >= Monme Then    '終わる問題数に達していなければ以下実行
 
-            L_Monme.Text = (Int32.Parse(Monme))   '何問目か
+            L_Monme.Text = Monme.ToString   '何問目か
             Onpu_Syutudai()  '問題の場所（ランダム生成）
 
             If Otodake = "ON" Then
